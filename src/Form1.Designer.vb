@@ -34,10 +34,14 @@ Partial Class Form1
         Me.DGV = New System.Windows.Forms.DataGridView
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.EmployeesBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.EmployeesBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton
         CType(Me.TestDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.EmployeesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WorkingDaysBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DGV, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmployeesBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.EmployeesBindingNavigator.SuspendLayout()
         Me.SuspendLayout()
         '
         'TreeView1
@@ -103,6 +107,22 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn2.HeaderText = "WorkingDay"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         '
+        'EmployeesBindingNavigator
+        '
+        Me.EmployeesBindingNavigator.BindingSource = Me.EmployeesBindingSource
+        Me.EmployeesBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EmployeesBindingNavigatorSaveItem})
+        Me.EmployeesBindingNavigator.Location = New System.Drawing.Point(0, 0)
+        Me.EmployeesBindingNavigator.Name = "EmployeesBindingNavigator"
+        Me.EmployeesBindingNavigator.Size = New System.Drawing.Size(567, 25)
+        Me.EmployeesBindingNavigator.TabIndex = 2
+        Me.EmployeesBindingNavigator.Text = "BindingNavigator1"
+        '
+        'EmployeesBindingNavigatorSaveItem
+        '
+        Me.EmployeesBindingNavigatorSaveItem.Name = "EmployeesBindingNavigatorSaveItem"
+        Me.EmployeesBindingNavigatorSaveItem.Size = New System.Drawing.Size(61, 22)
+        Me.EmployeesBindingNavigatorSaveItem.Text = "Save Data"
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -110,13 +130,18 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(567, 298)
         Me.Controls.Add(Me.DGV)
         Me.Controls.Add(Me.TreeView1)
+        Me.Controls.Add(Me.EmployeesBindingNavigator)
         Me.Name = "Form1"
         Me.Text = "Form1"
         CType(Me.TestDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EmployeesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.WorkingDaysBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DGV, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmployeesBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.EmployeesBindingNavigator.ResumeLayout(False)
+        Me.EmployeesBindingNavigator.PerformLayout()
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
@@ -129,5 +154,7 @@ Partial Class Form1
     Friend WithEvents DGV As System.Windows.Forms.DataGridView
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EmployeesBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents EmployeesBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
 
 End Class

@@ -1,8 +1,10 @@
 Public Class Form1
 
-    Private Sub EmployeesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EmployeesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeesBindingNavigatorSaveItem.Click
         ' Commits pending cell edits so UpdateAll sees them.
         Me.Validate()
+        Me.DGV.EndEdit()
+        If Me.DGV.DataSource IsNot Nothing Then Me.BindingContext(Me.DGV.DataSource).EndCurrentEdit()
         Me.EmployeesBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.TestDataSet)
 
@@ -33,9 +35,9 @@ Public Class Form1
                 DGV.DataSource = Nothing
             Else
                 Dim treeViewId As String = TreeView1.SelectedNode.Name
-                ' Builds a row filter from the node key, e.g. key 7 gives "ID=7", so the grid
+                ' Builds a row filter from the node key, e.g. key 7 gives "ID='7'", so the grid
                 ' shows only that employee's working days.
-                DGV.DataSource = New DataView(TestDataSet.workingdays, "ID=" & treeViewId, "", DataViewRowState.CurrentRows)
+                DGV.DataSource = New DataView(TestDataSet.workingdays, "ID='" & treeViewId & "'", "", DataViewRowState.CurrentRows)
             End If
         End If
     End Sub

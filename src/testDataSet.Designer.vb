@@ -930,3 +930,336 @@ Public Class testDataSet
         End Property
     End Class
 End Class
+
+Namespace testDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class employeesTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Npgsql.NpgsqlDataAdapter
+        
+        Private _connection As Global.Npgsql.NpgsqlConnection
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Adapter() As Global.Npgsql.NpgsqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.Npgsql.NpgsqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                Me.Adapter.SelectCommand.Connection = value
+                Me.Adapter.InsertCommand.Connection = value
+                Me.Adapter.UpdateCommand.Connection = value
+                Me.Adapter.DeleteCommand.Connection = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Npgsql.NpgsqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "employees"
+            tableMapping.ColumnMappings.Add("id", "ID")
+            tableMapping.ColumnMappings.Add("name", "Name")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.SelectCommand = New Global.Npgsql.NpgsqlCommand("SELECT ID, Name FROM employees", Me.Connection)
+            Me._adapter.InsertCommand = New Global.Npgsql.NpgsqlCommand("INSERT INTO employees (ID, Name) VALUES (@ID, @Name)", Me.Connection)
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.None
+            Me._adapter.InsertCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@ID", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "id"))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@Name", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "name"))
+            Me._adapter.UpdateCommand = New Global.Npgsql.NpgsqlCommand("UPDATE employees SET ID = @ID, Name = @Name WHERE ID = @Original_ID", Me.Connection)
+            Me._adapter.UpdateCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.None
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@ID", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "id"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@Name", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "name"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@Original_ID", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "id", Global.System.Data.ParameterDirection.Input, false, 0, 0, Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._adapter.DeleteCommand = New Global.Npgsql.NpgsqlCommand("DELETE FROM employees WHERE ID = @Original_ID", Me.Connection)
+            Me._adapter.DeleteCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.None
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@Original_ID", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "id", Global.System.Data.ParameterDirection.Input, false, 0, 0, Global.System.Data.DataRowVersion.Original, Nothing))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.Npgsql.NpgsqlConnection()
+            Me._connection.ConnectionString = Global.WindowsApplication16.My.MySettings.Default.testConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As testDataSet.employeesDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class workingdaysTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Npgsql.NpgsqlDataAdapter
+        
+        Private _connection As Global.Npgsql.NpgsqlConnection
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Adapter() As Global.Npgsql.NpgsqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.Npgsql.NpgsqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                Me.Adapter.SelectCommand.Connection = value
+                Me.Adapter.InsertCommand.Connection = value
+                Me.Adapter.UpdateCommand.Connection = value
+                Me.Adapter.DeleteCommand.Connection = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Npgsql.NpgsqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "workingdays"
+            tableMapping.ColumnMappings.Add("id", "ID")
+            tableMapping.ColumnMappings.Add("workingday", "WorkingDay")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.SelectCommand = New Global.Npgsql.NpgsqlCommand("SELECT ID, WorkingDay FROM workingdays", Me.Connection)
+            Me._adapter.InsertCommand = New Global.Npgsql.NpgsqlCommand("INSERT INTO workingdays (ID, WorkingDay) VALUES (@ID, @WorkingDay)", Me.Connection)
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.None
+            Me._adapter.InsertCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@ID", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "id"))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@WorkingDay", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "workingday"))
+            Me._adapter.UpdateCommand = New Global.Npgsql.NpgsqlCommand("UPDATE workingdays SET ID = @ID, WorkingDay = @WorkingDay WHERE ID IS NOT DISTINCT FROM @Original_ID AND WorkingDay IS NOT DISTINCT FROM @Original_WorkingDay", Me.Connection)
+            Me._adapter.UpdateCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.None
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@ID", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "id"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@WorkingDay", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "workingday"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@Original_ID", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "id", Global.System.Data.ParameterDirection.Input, false, 0, 0, Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@Original_WorkingDay", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "workingday", Global.System.Data.ParameterDirection.Input, false, 0, 0, Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._adapter.DeleteCommand = New Global.Npgsql.NpgsqlCommand("DELETE FROM workingdays WHERE ID IS NOT DISTINCT FROM @Original_ID AND WorkingDay IS NOT DISTINCT FROM @Original_WorkingDay", Me.Connection)
+            Me._adapter.DeleteCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.None
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@Original_ID", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "id", Global.System.Data.ParameterDirection.Input, false, 0, 0, Global.System.Data.DataRowVersion.Original, Nothing))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.Npgsql.NpgsqlParameter("@Original_WorkingDay", Global.NpgsqlTypes.NpgsqlDbType.Text, 0, "workingday", Global.System.Data.ParameterDirection.Input, false, 0, 0, Global.System.Data.DataRowVersion.Original, Nothing))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.Npgsql.NpgsqlConnection()
+            Me._connection.ConnectionString = Global.WindowsApplication16.My.MySettings.Default.testConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As testDataSet.workingdaysDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Writes the changes of all tables of a testDataSet in one transaction.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _updateOrder As UpdateOrderOption
+        
+        Private _employeesTableAdapter As employeesTableAdapter
+        
+        Private _workingdaysTableAdapter As workingdaysTableAdapter
+        
+        Private _backupDataSetBeforeUpdate As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UpdateOrder() As UpdateOrderOption
+            Get
+                Return Me._updateOrder
+            End Get
+            Set
+                Me._updateOrder = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property employeesTableAdapter() As employeesTableAdapter
+            Get
+                Return Me._employeesTableAdapter
+            End Get
+            Set
+                Me._employeesTableAdapter = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property workingdaysTableAdapter() As workingdaysTableAdapter
+            Get
+                Return Me._workingdaysTableAdapter
+            End Get
+            Set
+                Me._workingdaysTableAdapter = value
+            End Set
+        End Property
+        
+        '''<summary>
+        '''The data set's changes stay pending until the transaction is committed, so no backup is taken.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+            Get
+                Return Me._backupDataSetBeforeUpdate
+            End Get
+            Set
+                Me._backupDataSetBeforeUpdate = value
+            End Set
+        End Property
+        
+        '''<summary>
+        '''Writes inserted rows, then updated rows, then deleted rows, and returns the count of rows written.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function UpdateAll(ByVal dataSet As testDataSet) As Integer
+            If (dataSet Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("dataSet")
+            End If
+            If (dataSet.HasChanges = false) Then
+                Return 0
+            End If
+            Dim workConnection As Global.Npgsql.NpgsqlConnection = Me._employeesTableAdapter.Connection
+            Dim workConnOpened As Boolean = false
+            Dim revertConnections As Global.Npgsql.NpgsqlConnection() = New Global.Npgsql.NpgsqlConnection() {Me._employeesTableAdapter.Connection, Me._workingdaysTableAdapter.Connection}
+            Dim adapters As Global.Npgsql.NpgsqlDataAdapter() = New Global.Npgsql.NpgsqlDataAdapter() {Me._employeesTableAdapter.Adapter, Me._workingdaysTableAdapter.Adapter}
+            Dim writtenRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            Dim workTransaction As Global.Npgsql.NpgsqlTransaction = Nothing
+            Dim result As Integer = 0
+            Try 
+                If ((workConnection.State And Global.System.Data.ConnectionState.Open)  _
+                            <> Global.System.Data.ConnectionState.Open) Then
+                    workConnection.Open
+                    workConnOpened = true
+                End If
+                workTransaction = workConnection.BeginTransaction
+                Me._employeesTableAdapter.Connection = workConnection
+                Me._workingdaysTableAdapter.Connection = workConnection
+                For Each adapter As Global.Npgsql.NpgsqlDataAdapter In adapters
+                    adapter.AcceptChangesDuringUpdate = false
+                Next
+                '---- Inserted rows, then updated rows, of both tables ----
+                For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent}
+                    Dim employeesRows() As Global.System.Data.DataRow = dataSet.employees.Select(Nothing, Nothing, state)
+                    result = (result + Me._employeesTableAdapter.Update(employeesRows))
+                    writtenRows.AddRange(employeesRows)
+                    Dim workingdaysRows() As Global.System.Data.DataRow = dataSet.workingdays.Select(Nothing, Nothing, state)
+                    result = (result + Me._workingdaysTableAdapter.Update(workingdaysRows))
+                    writtenRows.AddRange(workingdaysRows)
+                Next
+                '---- Deleted rows, in the reverse order of the tables ----
+                Dim deletedWorkingdays() As Global.System.Data.DataRow = dataSet.workingdays.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                result = (result + Me._workingdaysTableAdapter.Update(deletedWorkingdays))
+                writtenRows.AddRange(deletedWorkingdays)
+                Dim deletedEmployees() As Global.System.Data.DataRow = dataSet.employees.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                result = (result + Me._employeesTableAdapter.Update(deletedEmployees))
+                writtenRows.AddRange(deletedEmployees)
+                workTransaction.Commit
+                For Each row As Global.System.Data.DataRow In writtenRows
+                    row.AcceptChanges
+                Next
+            Catch ex As Global.System.Exception
+                If (Not (workTransaction) Is Nothing) Then
+                    workTransaction.Rollback
+                End If
+                Throw
+            Finally
+                If workConnOpened Then
+                    workConnection.Close
+                End If
+                Me._employeesTableAdapter.Connection = revertConnections(0)
+                Me._workingdaysTableAdapter.Connection = revertConnections(1)
+                For Each adapter As Global.Npgsql.NpgsqlDataAdapter In adapters
+                    adapter.AcceptChangesDuringUpdate = true
+                Next
+            End Try
+            Return result
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+        End Enum
+    End Class
+End Namespace
