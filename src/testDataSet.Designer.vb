@@ -1199,7 +1199,7 @@ Namespace testDataSetTableAdapters
             End If
             Dim workConnection As Global.Npgsql.NpgsqlConnection = Me._employeesTableAdapter.Connection
             Dim workConnOpened As Boolean = false
-            Dim revertConnections As Global.Npgsql.NpgsqlConnection() = New Global.Npgsql.NpgsqlConnection() {Me._employeesTableAdapter.Connection, Me._workingdaysTableAdapter.Connection}
+            Dim revertConnection As Global.Npgsql.NpgsqlConnection = Me._workingdaysTableAdapter.Connection
             Dim adapters As Global.Npgsql.NpgsqlDataAdapter() = New Global.Npgsql.NpgsqlDataAdapter() {Me._employeesTableAdapter.Adapter, Me._workingdaysTableAdapter.Adapter}
             Dim writtenRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
             Dim workTransaction As Global.Npgsql.NpgsqlTransaction = Nothing
@@ -1211,7 +1211,6 @@ Namespace testDataSetTableAdapters
                     workConnOpened = true
                 End If
                 workTransaction = workConnection.BeginTransaction
-                Me._employeesTableAdapter.Connection = workConnection
                 Me._workingdaysTableAdapter.Connection = workConnection
                 For Each adapter As Global.Npgsql.NpgsqlDataAdapter In adapters
                     adapter.AcceptChangesDuringUpdate = false
@@ -1245,8 +1244,7 @@ Namespace testDataSetTableAdapters
                 If workConnOpened Then
                     workConnection.Close
                 End If
-                Me._employeesTableAdapter.Connection = revertConnections(0)
-                Me._workingdaysTableAdapter.Connection = revertConnections(1)
+                Me._workingdaysTableAdapter.Connection = revertConnection
                 For Each adapter As Global.Npgsql.NpgsqlDataAdapter In adapters
                     adapter.AcceptChangesDuringUpdate = true
                 Next
