@@ -7,7 +7,11 @@ if ! command -v pg_ctlcluster >/dev/null; then
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y postgresql
 fi
-service postgresql start
+# Where no server answers, a socket lock left by one that is gone (its PID still held by a zombie) would stop a new one.
+if ! pg_isready -q; then
+    rm -f /var/run/postgresql/.s.PGSQL.5432.lock
+    service postgresql start
+fi
 runuser -u postgres -- psql -q -v ON_ERROR_STOP=1 <<'SQL'
 SELECT 'CREATE ROLE test LOGIN PASSWORD ''test''' WHERE NOT EXISTS (SELECT FROM pg_roles WHERE rolname = 'test')\gexec
 SELECT 'CREATE DATABASE test OWNER test' WHERE NOT EXISTS (SELECT FROM pg_database WHERE datname = 'test')\gexec
